@@ -21,8 +21,8 @@ static int opened;
 static unsigned char out_port[PORTS];
 static char command[64];
 static size_t command_len;
-static char reply[64];
-static size_t reply_len, reply_pos;
+static char received[512]; /* replies waiting to be read, each ending in CR */
+static size_t received_len, received_pos;
 
 static int hex_digit(char c)
 {
@@ -60,11 +60,13 @@ static int input_port(int p)
     return value < 0 ? 0 : value;
 }
 
-/* Carries out the command in command[0..n) and leaves its reply, if any, to be read. */
+/* Carries out the command in command[0..n) and queues its reply, if any, to be read. */
 static void take_command(size_t n)
 {
     const char *c = command;
     int p = n > 2 ? hex_digit(c[2]) : -1;
+    char reply[64];
+    size_t reply_len;
     int i;
 
     reply[0] = '\0';
@@ -110,11 +112,16 @@ static void take_command(size_t n)
         }
     }
     fprintf(stderr, "board took: %.*s\n", (int)n, c);
-    reply_pos = 0;
     reply_len = strlen(reply);
-    if (reply_len > 0) {
-        fprintf(stderr, "board gave: %s\n", reply);
-        reply[reply_len++] = '\r';
+    if (reply_len == 0) return;
+    fprintf(stderr, "board gave: %s\n", reply);
+    received_len -= received_pos;
+    memmove(received, received + received_pos, received_len);
+    received_pos = 0;
+    if (received_len + reply_len < sizeof received) {
+        memcpy(received + received_len, reply, reply_len);
+        received_len += reply_len;
+        received[received_len++] = '\r';
     }
 }
 
@@ -155,7 +162,7 @@ int FT_SetTimeouts(int handle, int read_timeout, int write_timeout)
 int FT_Purge(int handle, int mask)
 {
     if (!is_open(handle)) return FT_INVALID_HANDLE;
-    if (mask & 1) reply_len = reply_pos = 0;
+    if (mask & 1) received_len = received_pos = 0;
     if (mask & 2) command_len = 0;
     return FT_OK;
 }
@@ -179,12 +186,12 @@ int FT_Write(int handle, const char *buffer, int size, int *written)
 
 int FT_Read(int handle, char *buffer, int size, int *bytes_read)
 {
-    size_t n = reply_len - reply_pos;
+    size_t n = received_len - received_pos;
 
     if (!is_open(handle)) return FT_INVALID_HANDLE;
     if (n > (size_t)size) n = (size_t)size;
-    memcpy(buffer, reply + reply_pos, n);
-    reply_pos += n;
+    memcpy(buffer, received + received_pos, n);
+    received_pos += n;
     *bytes_read = (int)n;
     return FT_OK;
 }
