@@ -20,8 +20,8 @@ Public Class JobTests
 
     ''' <summary>Lets the window's timer poll the board a few times.</summary>
     Private Sub Poll()
-        Dim Until As Date = Now.AddMilliseconds(300)
-        Do While Now < Until
+        Dim Deadline As Date = Now.AddMilliseconds(300)
+        Do While Now < Deadline
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
