@@ -131,7 +131,7 @@ Partial Friend Class FrmUsbIoMini
 				Call mPortOut(I, 2 ^ J)
 				Call mWaitH(200)
 			Next J
-			Call mPortOut(0, 0)
+			Call mPortOut(I, 0)
 		Next I
 		Call mPortOut(0, 0)
 	End Sub
