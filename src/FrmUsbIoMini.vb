@@ -73,11 +73,8 @@ Partial Friend Class FrmUsbIoMini
     End Sub
 
     Private Sub FrmUsbIoMini_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        Dim Cancel As Short = eventArgs.Cancel
 		Timer1.Enabled = False
 		Call mUSB_Close()
-
-        eventArgs.Cancel = Cancel
     End Sub
 
     Private Sub FrmUsbIoMini_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Closed
