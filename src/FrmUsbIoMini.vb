@@ -135,11 +135,9 @@ Partial Friend Class FrmUsbIoMini
 
 	Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
 		Dim I As Short
-		Dim J As Object
 		Call mGetIOport()
 		For I = 0 To 7
-			' J is never set, so J \ 2 is 0 and element 0 is read.
-			If (mBlock_IO_data(J \ 2) And 2 ^ I) Then
+			If (mBlock_IO_data(0) And 2 ^ I) Then
 				In0(I).BackColor = System.Drawing.ColorTranslator.FromOle(&HFFFF00)
 			Else
 				In0(I).BackColor = System.Drawing.ColorTranslator.FromOle(&HFFFFC0)
