@@ -89,9 +89,9 @@ Partial Friend Class FrmUsbIoMini
 
 	Private Sub Out0_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Out0.Click
         Dim Index As Short = Out0.GetIndex(eventSender)
-		' 12632319 is &HC0C0FF, the off colour, so a button showing off is switched on and any
-		' other colour is switched off.
-		If System.Drawing.ColorTranslator.ToOle(Out0(Index).BackColor) = 12632319 Then
+		' &HC0C0FF is the off colour, so a button showing off is switched on and any other colour
+		' is switched off.
+		If System.Drawing.ColorTranslator.ToOle(Out0(Index).BackColor) = &HC0C0FF Then
 			Out0(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
 			Call mBitOn(0, Index)
 		Else
@@ -102,7 +102,7 @@ Partial Friend Class FrmUsbIoMini
 
 	Private Sub Out1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Out1.Click
         Dim Index As Short = Out1.GetIndex(eventSender)
-		If System.Drawing.ColorTranslator.ToOle(Out1(Index).BackColor) = 12632319 Then
+		If System.Drawing.ColorTranslator.ToOle(Out1(Index).BackColor) = &HC0C0FF Then
 			Out1(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
 			Call mBitOn(1, Index)
 		Else
